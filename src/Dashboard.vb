@@ -1,0 +1,3 @@
+Public Class Dashboard
+
+End Class
