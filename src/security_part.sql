@@ -1,0 +1,6 @@
+CREATE DATABASE IF NOT EXISTS security_part;
+CREATE TABLE IF NOT EXISTS security_part.accounts (
+    name VARCHAR(100) NOT NULL,
+    email VARCHAR(100) NOT NULL PRIMARY KEY,
+    password VARCHAR(255) NOT NULL
+);
