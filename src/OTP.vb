@@ -2,6 +2,7 @@ Option Explicit On
 Imports System.Net.Mail
 Imports MySql.Data.MySqlClient
 Imports System.Text.RegularExpressions
+Imports System.Configuration
 
 Public Class OTP
     Dim db_conn As MySqlConnection
@@ -31,14 +32,14 @@ Public Class OTP
 
     Public Sub emails()
         Dim message As New MailMessage
-        Dim smtp As New SmtpClient("smtp.gmail.com")
+        Dim smtp As New SmtpClient(ConfigurationManager.AppSettings("SmtpHost"))
         message.From = New MailAddress("otp.sender@mailer.example")
         message.To.Add(mail)
         message.Subject = "Your OTP code"
         message.Body = "Your OTP code is " + a
-        smtp.Port = 587
+        smtp.Port = CInt(ConfigurationManager.AppSettings("SmtpPort"))
         smtp.Credentials = New System.Net.NetworkCredential("otp.sender@mailer.example", "YOUR_SMTP_PASSWORD")
-        smtp.EnableSsl = True
+        smtp.EnableSsl = CBool(ConfigurationManager.AppSettings("SmtpSsl"))
         smtp.Send(message)
         MessageBox.Show("Your OTP will be sent to your email", "Code Sent", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
