@@ -65,6 +65,20 @@ Module Ui
         Return CStr(Sql("SELECT password FROM security_part.accounts WHERE email = @email", email))
     End Function
 
+    ' Empties the mail server of stubs/, so that the next mail is the only one there
+    Sub ClearMail()
+        Using web As New Net.WebClient()
+            web.UploadString("http://127.0.0.1:1080/email/all", "DELETE", "")
+        End Using
+    End Sub
+
+    ' The JSON of the messages that the mail server of stubs/ has received
+    Function Mail() As String
+        Using web As New Net.WebClient()
+            Return web.DownloadString("http://127.0.0.1:1080/email")
+        End Using
+    End Function
+
     Sub AddAccount(email As String, password As String)
         Sql("INSERT INTO security_part.accounts (name, email, password) VALUES ('Test', @email, @password)", email, New Enrollment.Encryptor().Encrypt(password, email))
     End Sub

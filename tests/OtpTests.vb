@@ -1,0 +1,72 @@
+Imports System.Text.RegularExpressions
+
+Public Class OtpTests
+    <Fact>
+    Sub MailedCodeResetsThePasswordAndTheNewOneLogsIn()
+        Dim email = NewEmail()
+        AddAccount(email, "Secret_123")
+        ClearMail()
+        OnUiThread(Sub()
+                       Dim login = Forms.frmLogin
+                       login.Show()
+                       login.btn_forgot_pass.PerformClick()
+                       Dim form = Forms.OTP
+                       Assert.True(form.Visible)
+                       form.tb_mail.Text = email
+                       Assert.Equal({"Your OTP will be sent to your email"}, MessagesOf(form.btn_OTP))
+                       Assert.True(form.Panel2.Visible)
+                       Dim sent = Mail()
+                       Assert.Contains(email, sent)
+                       form.tb_vercode.Text = Regex.Match(sent, "Your OTP code is (\d{6})\b").Groups(1).Value
+                       Assert.Empty(MessagesOf(form.btn_verify))
+                       Assert.True(form.Panel3.Visible)
+                       form.tb_pass.Text = "Better_456"
+                       form.tb_retpass.Text = "Better_456"
+                       Assert.Equal({"Successfully Saved"}, MessagesOf(form.btn_update))
+                       Assert.False(form.Visible)
+                       Assert.True(login.Visible)
+                       login.tb_mail.Text = email
+                       login.tb_pass.Text = "Secret_123"
+                       Assert.Equal({"Password Incorrect"}, MessagesOf(login.btn_ok))
+                       login.tb_pass.Text = "Better_456"
+                       Assert.Empty(MessagesOf(login.btn_ok))
+                       Assert.True(Forms.Dashboard.Visible)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Sub MissingOrWrongInputIsRefusedAndThePasswordStays()
+        Dim email = NewEmail()
+        AddAccount(email, "Secret_123")
+        OnUiThread(Sub()
+                       Dim form = Forms.OTP
+                       form.Show()
+                       Assert.Equal({"Please fill-up first"}, MessagesOf(form.btn_OTP))
+                       Assert.Equal({"Please input your code!"}, MessagesOf(form.btn_verify))
+                       form.tb_vercode.Text = "123456"
+                       Assert.Equal({"Invalid OTP!"}, MessagesOf(form.btn_verify))
+                       form.tb_mail.Text = email
+                       form.tb_pass.Text = "better_456"
+                       form.tb_retpass.Text = "better_456"
+                       Assert.Equal({"Invalid Input:" & vbCrLf & "Password is weak"}, MessagesOf(form.btn_update))
+                       form.tb_pass.Text = "Better_456"
+                       Assert.Equal({"Password Not Match!"}, MessagesOf(form.btn_update))
+                       Assert.Equal("Secret_123", New Enrollment.Encryptor().Decrypt(StoredPassword(email), email))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Sub BackButtonsMoveBetweenThePanelsAndToTheLoginWindow()
+        OnUiThread(Sub()
+                       Dim form = Forms.OTP
+                       form.Show()
+                       form.Button2.PerformClick()
+                       Assert.Equal({False, True, False}, {form.Panel1.Visible, form.Panel2.Visible, form.Panel3.Visible})
+                       form.btn_back.PerformClick()
+                       Assert.Equal({True, False, False}, {form.Panel1.Visible, form.Panel2.Visible, form.Panel3.Visible})
+                       form.Button1.PerformClick()
+                       Assert.False(form.Visible)
+                       Assert.True(Forms.frmLogin.Visible)
+                   End Sub)
+    End Sub
+End Class
