@@ -8,7 +8,7 @@ cd "$(dirname "$0")"
 data=$PWD/.data
 
 missing=$(for p in mono-runtime mono-devel libmono-system-windows-forms4.0-cil xvfb xauth mariadb-server; do
-    dpkg -s "$p" >/dev/null 2>&1 || echo "$p"; done)
+    dpkg-query -W -f='${Status}\n' "$p" 2>/dev/null | grep -q 'ok installed' || echo "$p"; done)
 if [ -n "$missing" ]; then
     apt-get update -qq
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $missing >/dev/null
