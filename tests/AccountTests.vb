@@ -76,9 +76,7 @@ Public Class AccountTests
         OnUiThread(Sub()
                        Dim login = Forms.frmLogin
                        login.Show()
-                       login.tb_mail.Text = email
-                       login.tb_pass.Text = "Secret_123"
-                       Assert.Empty(MessagesOf(login.btn_ok))
+                       Assert.Empty(LogInAs(email, "Secret_123"))
                        Assert.True(Forms.Dashboard.Visible)
                        Assert.False(login.Visible)
                    End Sub)
@@ -93,9 +91,7 @@ Public Class AccountTests
         OnUiThread(Sub()
                        Dim login = Forms.frmLogin
                        login.Show()
-                       login.tb_mail.Text = email
-                       login.tb_pass.Text = password
-                       Assert.Equal({message}, MessagesOf(login.btn_ok))
+                       Assert.Equal({message}, LogInAs(email, password))
                        Assert.True(login.Visible)
                        Assert.Equal("", login.tb_pass.Text)
                    End Sub)

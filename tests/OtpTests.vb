@@ -25,11 +25,8 @@ Public Class OtpTests
                        Assert.Equal({"Successfully Saved"}, MessagesOf(form.btn_update))
                        Assert.False(form.Visible)
                        Assert.True(login.Visible)
-                       login.tb_mail.Text = email
-                       login.tb_pass.Text = "Secret_123"
-                       Assert.Equal({"Password Incorrect"}, MessagesOf(login.btn_ok))
-                       login.tb_pass.Text = "Better_456"
-                       Assert.Empty(MessagesOf(login.btn_ok))
+                       Assert.Equal({"Password Incorrect"}, LogInAs(email, "Secret_123"))
+                       Assert.Empty(LogInAs(email, "Better_456"))
                        Assert.True(Forms.Dashboard.Visible)
                    End Sub)
     End Sub

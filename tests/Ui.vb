@@ -47,6 +47,13 @@ Module Ui
         Return texts
     End Function
 
+    ' Types the email and password into the login window and clicks OK
+    Function LogInAs(email As String, password As String) As List(Of String)
+        Forms.frmLogin.tb_mail.Text = email
+        Forms.frmLogin.tb_pass.Text = password
+        Return MessagesOf(Forms.frmLogin.btn_ok)
+    End Function
+
     Function NewEmail() As String
         Return Guid.NewGuid().ToString("N") & "@gmail.com"
     End Function
