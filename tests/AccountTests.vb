@@ -77,8 +77,11 @@ Public Class AccountTests
                        Dim login = Forms.frmLogin
                        login.Show()
                        Assert.Empty(LogInAs(email, "Secret_123"))
-                       Assert.True(Forms.Dashboard.Visible)
+                       Dim dashboard = Forms.Dashboard
+                       Assert.True(dashboard.Visible)
                        Assert.False(login.Visible)
+                       dashboard.Close()
+                       Assert.True(login.IsDisposed)
                    End Sub)
     End Sub
 
