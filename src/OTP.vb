@@ -71,7 +71,7 @@ Public Class OTP
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btn_update.Click
         db_conn = New MySqlConnection
-        db_conn.ConnectionString = "host = 127.0.0.1; userid = root; Sslmode = none; database = security_part"
+        db_conn.ConnectionString = ConfigurationManager.ConnectionStrings("accounts").ConnectionString
         Dim encrypt As New Encryptor
         Dim pass As String = encrypt.Encrypt(tb_pass.Text, tb_mail.Text)
 

@@ -1,5 +1,6 @@
 Imports MySql.Data.MySqlClient
 Imports System.Text.RegularExpressions
+Imports System.Configuration
 Public Class Sign_up
     Dim db_conn As MySqlConnection
     Dim db_com As MySqlCommand
@@ -14,7 +15,7 @@ Public Class Sign_up
         Dim encrypted As New Encryptor
 
         db_conn = New MySqlConnection
-        db_conn.ConnectionString = "host = 127.0.0.1; userid = root; Sslmode = none"
+        db_conn.ConnectionString = ConfigurationManager.ConnectionStrings("accounts").ConnectionString
         Try
 
             Dim password As String = encrypted.Encrypt(tb_pass.Text, tb_email.Text)

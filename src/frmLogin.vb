@@ -1,6 +1,7 @@
 Imports MySql.Data.MySqlClient
 Imports System.Math
 Imports System.Security.Cryptography
+Imports System.Configuration
 Public Class frmLogin
     Dim db_conn As MySqlConnection
     Dim db_com As MySqlCommand
@@ -22,7 +23,7 @@ Public Class frmLogin
         Dim pass As String
 
         Try
-            Me.db_conn = New MySqlConnection("host = 127.0.0.1; userid = root; Sslmode = none")
+            Me.db_conn = New MySqlConnection(ConfigurationManager.ConnectionStrings("accounts").ConnectionString)
             Dim cmd As New MySqlDataAdapter("SELECT password FROM security_part.accounts WHERE email = @email", Me.db_conn)
             cmd.SelectCommand.Parameters.AddWithValue("@email", tb_mail.Text)
             Dim dt As New DataTable()
