@@ -12,6 +12,7 @@ Public Class OTP
     Dim a As String
     Dim mail As String
     Dim passcor As Boolean = False
+    Dim tries As Integer
 
     Private Sub btn_ok_Click(sender As Object, e As EventArgs) Handles btn_OTP.Click
 
@@ -23,7 +24,12 @@ Public Class OTP
         'OTP code(6-digit) generator
         gen_code()
         'to send email
-        emails()
+        Try
+            emails()
+        Catch ex As Exception
+            MessageBox.Show("Something went wrong", "Send OTP", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End Try
         Panel1.Visible = False
         Panel2.Visible = True
         Panel3.Visible = False
@@ -50,6 +56,7 @@ Public Class OTP
             b.GetBytes(bytes)
             a = Convert.ToString(100000 + CInt(BitConverter.ToUInt32(bytes, 0) Mod 899999UI))
         End Using
+        tries = 0
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_verify.Click
@@ -64,6 +71,9 @@ Public Class OTP
             Panel2.Visible = False
             Panel3.Visible = True
         Else
+            'three wrong tries drop the code: a new one must be sent
+            tries += 1
+            If tries = 3 Then a = Nothing
             MessageBox.Show("Invalid OTP!")
             Exit Sub
         End If
@@ -73,7 +83,7 @@ Public Class OTP
         db_conn = New MySqlConnection
         db_conn.ConnectionString = ConfigurationManager.ConnectionStrings("accounts").ConnectionString
         Dim encrypt As New Encryptor
-        Dim pass As String = encrypt.Encrypt(tb_pass.Text, tb_mail.Text)
+        Dim pass As String = encrypt.Encrypt(tb_pass.Text, mail)
 
         If passcor = False Then
             MessageBox.Show("Invalid Input:" + vbCrLf + "Password is weak", "Sign up", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -87,9 +97,13 @@ Public Class OTP
 
                 db_com = New MySqlCommand(db_query, db_conn)
                 db_com.Parameters.AddWithValue("@pass", pass)
-                db_com.Parameters.AddWithValue("@mail", tb_mail.Text)
+                db_com.Parameters.AddWithValue("@mail", mail)
 
                 db_read = db_com.ExecuteReader
+                If db_read.RecordsAffected = 0 Then
+                    MessageBox.Show("No Account Found")
+                    Exit Sub
+                End If
 
                 MessageBox.Show("Successfully Saved")
 
@@ -102,9 +116,14 @@ Public Class OTP
                 tb_pass.Clear()
                 tb_retpass.Clear()
                 tb_vercode.Clear()
+                Panel1.Visible = True
+                Panel2.Visible = False
+                Panel3.Visible = False
                 frmLogin.Show()
             Catch ex As Exception
                 MessageBox.Show("Something went wrong", "New Password", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Finally
+                db_conn.Close()
             End Try
         Else
             MessageBox.Show("Password Not Match!")
@@ -115,6 +134,8 @@ Public Class OTP
         tb_pass.Text = "Input New Password"
         tb_retpass.Text = "Retype New Password"
         txt_pass.Hide()
+        Panel2.Visible = False
+        Panel3.Visible = False
     End Sub
 
     Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles btn_back.Click
@@ -136,7 +157,7 @@ Public Class OTP
 
     Private Sub tb_pass_TextChanged(sender As Object, e As EventArgs) Handles tb_pass.TextChanged
         Dim hasNumber As New Regex("[0-9]")
-        Dim hasSpecial As New Regex("[_,@,&,-,*,#,%]")
+        Dim hasSpecial As New Regex("[_,@,&,\-,*,#,%]")
         Dim hasUpper As New Regex("[A-Z]")
         Dim hasnum, hasupp, hassc As Boolean
         hasnum = False
@@ -148,7 +169,7 @@ Public Class OTP
         hasnum = hasNumber.IsMatch(tb_pass.Text)
         hassc = hasSpecial.IsMatch(tb_pass.Text)
 
-        If tb_pass.Text = "" Or tb_pass.Text = "Password" Then
+        If tb_pass.Text = "" Or tb_pass.Text = "Input New Password" Then
             txt_pass.Visible = False
             Exit Sub
         End If
@@ -161,10 +182,12 @@ Public Class OTP
         ElseIf hasupp = False Or hasnum = False Then
             txt_pass.Text = "Password must contain atleast " + vbCrLf + "one uppercase or a number (Weak)"
             txt_pass.ForeColor = Color.OrangeRed
+            txt_pass.Visible = True
             Exit Sub
         ElseIf hassc = False Then
             txt_pass.Text = "Password must contain atleast " + vbCrLf + "one special character (_,*,-,&) (Moderate)"
             txt_pass.ForeColor = Color.Gold
+            txt_pass.Visible = True
             passcor = True
             Exit Sub
         Else

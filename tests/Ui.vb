@@ -2,6 +2,7 @@ Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 Imports MySql.Data.MySqlClient
+Imports System.Text.RegularExpressions
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -84,6 +85,17 @@ Module Ui
         Using web As New Net.WebClient()
             Return web.DownloadString("http://127.0.0.1:1080/email")
         End Using
+    End Function
+
+    ' Sends the OTP form's code to the email and returns the code that the mail server of stubs/ received
+    Function SendCode(form As Enrollment.OTP, email As String) As String
+        ClearMail()
+        form.tb_mail.Text = email
+        Assert.Equal({"Your OTP will be sent to your email"}, MessagesOf(form.btn_OTP))
+        Assert.True(form.Panel2.Visible)
+        Dim sent = Mail()
+        Assert.Contains(email, sent)
+        Return Regex.Match(sent, "Your OTP code is (\d{6})\b").Groups(1).Value
     End Function
 
     Sub AddAccount(email As String, password As String)
