@@ -34,21 +34,23 @@ Public Class Sign_up
             db_conn.Close()
             Me.Hide()
             frmLogin.Show()
+            frmLogin.Label3.Hide()
+            frmLogin.btn_sign_up.Hide()
 
             tb_name.Text = "Surname, Given Name, Middle Initial"
             tb_email.Text = "Input Email Address"
             tb_pass.Text = "Input Password"
             tb_retpass.Text = "Retype Password"
+        Catch ex As Exception
+            MessageBox.Show("Something went wrong", "Sign up", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
-
+        Finally
+            db_conn.Close()
             tb_name.Enabled = True
             tb_email.Enabled = True
             tb_pass.Enabled = True
             tb_retpass.Enabled = True
             btn_account.Enabled = True
-        Catch ex As Exception
-            MessageBox.Show("Something went wrong", "Sign up", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-
         End Try
 
     End Sub
@@ -56,7 +58,7 @@ Public Class Sign_up
     Private Sub btn_account_Click(sender As Object, e As EventArgs) Handles btn_account.Click
 
         Try
-            If tb_name.Text = "" Or tb_email.Text = "" Or tb_pass.Text = "" Or tb_retpass.Text = "" Then
+            If tb_name.Text = "" Or tb_name.Text = "Surname, Given Name, Middle Initial" Or tb_email.Text = "" Or tb_pass.Text = "" Or tb_retpass.Text = "" Then
                 MessageBox.Show("Invalid Input:" & vbNewLine & "Please fill all fields or check your inputs", "Sign up", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
 
@@ -72,8 +74,6 @@ Public Class Sign_up
                     tb_retpass.Enabled = False
                     btn_account.Enabled = False
                     inputs()
-                    frmLogin.Label3.Hide()
-                    frmLogin.btn_sign_up.Hide()
                 Else
                     MessageBox.Show("Password Don't Match", "Password", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
@@ -179,7 +179,7 @@ Public Class Sign_up
     End Sub
 
     Private Sub tb_email_TextChanged(sender As Object, e As EventArgs) Handles tb_email.TextChanged
-        Dim pattern As New Regex("@gmail.com")
+        Dim pattern As New Regex("^[^@\s]+@gmail\.com$")
         Dim mcount As Boolean = False
         mcount = False
         mcount = pattern.IsMatch(tb_email.Text)
@@ -194,7 +194,7 @@ Public Class Sign_up
     Private Sub tb_pass_TextChanged(sender As Object, e As EventArgs) Handles tb_pass.TextChanged
         Dim pupper As New Regex("[A-Z]")
         Dim pnum As New Regex("[0-9]")
-        Dim pspecial As New Regex("[_,@,&,-,*,#,%]")
+        Dim pspecial As New Regex("[_,@,&,\-,*,#,%]")
 
 
         Dim matcheruppercase As Boolean = False
@@ -208,7 +208,7 @@ Public Class Sign_up
         matchernum = pnum.IsMatch(tb_pass.Text)
         matcherspecial = pspecial.IsMatch(tb_pass.Text)
 
-        If tb_pass.Text = "" Or tb_pass.Text = "Password" Then
+        If tb_pass.Text = "" Or tb_pass.Text = "Input Password" Then
             txt_pass.Visible = False
             passcor = False
         ElseIf tb_pass.Text.Length < 8 Then
@@ -219,10 +219,12 @@ Public Class Sign_up
         ElseIf matcheruppercase = False Or matchernum = False Then
             txt_pass.Text = "Password must contain atleast " & vbNewLine & "one uppercase or a number (Weak)"
             txt_pass.ForeColor = Color.OrangeRed
+            txt_pass.Visible = True
             passcor = False
         ElseIf matcherspecial = False Then
             txt_pass.Text = "Password must contain atleast " & vbNewLine & "one special character (_,*,-,&) (Moderate)"
             txt_pass.ForeColor = Color.Gold
+            txt_pass.Visible = True
             passcor = True
         Else
             txt_pass.Visible = True

@@ -37,8 +37,10 @@ Public Class frmLogin
             Else
                 MessageBox.Show("Password Incorrect")
             End If
-        Catch ex As Exception
+        Catch ex As IndexOutOfRangeException
             MessageBox.Show("No Account Found")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
         db_conn.Dispose()
         tb_pass.Clear()

@@ -23,15 +23,17 @@ Public Class AccountTests
     End Sub
 
     <Theory>
-    <InlineData("", "Secret_123", "Secret_123", "Please fill all fields or check your inputs")>
-    <InlineData("juan@yahoo.com", "Secret_123", "Secret_123", "Please input a valid email address")>
-    <InlineData("@gmail.com", "secret_123", "secret_123", "Password is weak")>
-    <InlineData("@gmail.com", "Secret_123", "Secret_124", "Password Don't Match")>
-    Sub SignUpRefusesBadInputAndSavesNothing(email As String, password As String, retyped As String, message As String)
+    <InlineData("Cruz, Juan, D", "", "Secret_123", "Secret_123", "Please fill all fields or check your inputs")>
+    <InlineData("Surname, Given Name, Middle Initial", "@gmail.com", "Secret_123", "Secret_123", "Please fill all fields or check your inputs")>
+    <InlineData("Cruz, Juan, D", "juan@yahoo.com", "Secret_123", "Secret_123", "Please input a valid email address")>
+    <InlineData("Cruz, Juan, D", "@gmail.com", "secret_123", "secret_123", "Password is weak")>
+    <InlineData("Cruz, Juan, D", "@gmail.com", "Secret_123", "Secret_124", "Password Don't Match")>
+    Sub SignUpRefusesBadInputAndSavesNothing(name As String, email As String, password As String, retyped As String, message As String)
         If email.StartsWith("@") Then email = NewEmail()
         OnUiThread(Sub()
                        Dim form = Forms.Sign_up
                        form.Show()
+                       form.tb_name.Text = name
                        form.tb_email.Text = email
                        form.tb_pass.Text = password
                        form.tb_retpass.Text = retyped
@@ -40,6 +42,27 @@ Public Class AccountTests
                        Assert.EndsWith(message, messages(0))
                        Assert.True(form.btn_account.Enabled)
                        Assert.Null(StoredPassword(email))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Sub SignUpWithAnEmailAlreadyUsedCanBeTriedAgain()
+        Dim email = NewEmail()
+        AddAccount(email, "Secret_123")
+        OnUiThread(Sub()
+                       Forms.frmLogin.Show()
+                       Forms.frmLogin.btn_sign_up.PerformClick()
+                       Dim form = Forms.Sign_up
+                       form.tb_name.Text = "Cruz, Juan, D"
+                       form.tb_email.Text = email
+                       form.tb_pass.Text = "Better_456"
+                       form.tb_retpass.Text = "Better_456"
+                       Assert.Equal({"Something went wrong"}, MessagesOf(form.btn_account))
+                       Assert.True(form.Visible)
+                       Assert.True(form.tb_email.Enabled And form.tb_pass.Enabled And form.btn_account.Enabled)
+                       Assert.Equal("Secret_123", New Enrollment.Encryptor().Decrypt(StoredPassword(email), email))
+                       form.btn_sign_up.PerformClick()
+                       Assert.True(Forms.frmLogin.btn_sign_up.Visible)
                    End Sub)
     End Sub
 
