@@ -14,7 +14,7 @@ Public Class OTP
     Dim passcor As Boolean = False
     Dim tries As Integer
 
-    Private Sub btn_ok_Click(sender As Object, e As EventArgs) Handles btn_OTP.Click
+    Private Sub btn_OTP_Click(sender As Object, e As EventArgs) Handles btn_OTP.Click
 
         If (tb_mail.Text = "") Then
             MessageBox.Show("Please fill-up first")
@@ -59,7 +59,7 @@ Public Class OTP
         tries = 0
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_verify.Click
+    Private Sub btn_verify_Click(sender As Object, e As EventArgs) Handles btn_verify.Click
 
         If (tb_vercode.Text = "") Then
             MessageBox.Show("Please input your code!")
@@ -79,7 +79,7 @@ Public Class OTP
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btn_update.Click
+    Private Sub btn_update_Click(sender As Object, e As EventArgs) Handles btn_update.Click
         db_conn = New MySqlConnection
         db_conn.ConnectionString = ConfigurationManager.ConnectionStrings("accounts").ConnectionString
         Dim encrypt As New Encryptor
@@ -138,18 +138,18 @@ Public Class OTP
         Panel3.Visible = False
     End Sub
 
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles btn_back.Click
+    Private Sub btn_back_Click(sender As Object, e As EventArgs) Handles btn_back.Click
         Panel1.Visible = True
         Panel2.Visible = False
         Panel3.Visible = False
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Me.Hide()
         frmLogin.Show()
     End Sub
 
-    Private Sub Button2_Click_2(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Panel1.Visible = False
         Panel2.Visible = True
         Panel3.Visible = False
