@@ -9,7 +9,7 @@ Public Class OTP
     Dim db_com As MySqlCommand
     Dim db_read As MySqlDataReader
     Dim db_query As String
-    Dim a As String
+    Dim code As String
     Dim mail As String
     Dim passcor As Boolean = False
     Dim tries As Integer
@@ -42,7 +42,7 @@ Public Class OTP
         message.From = New MailAddress("otp.sender@mailer.example")
         message.To.Add(mail)
         message.Subject = "Your OTP code"
-        message.Body = "Your OTP code is " + a
+        message.Body = "Your OTP code is " + code
         smtp.Port = CInt(ConfigurationManager.AppSettings("SmtpPort"))
         smtp.Credentials = New System.Net.NetworkCredential("otp.sender@mailer.example", "YOUR_SMTP_PASSWORD")
         smtp.EnableSsl = CBool(ConfigurationManager.AppSettings("SmtpSsl"))
@@ -51,10 +51,10 @@ Public Class OTP
     End Sub
 
     Public Sub gen_code()
-        Using b As New System.Security.Cryptography.RNGCryptoServiceProvider
+        Using rng As New System.Security.Cryptography.RNGCryptoServiceProvider
             Dim bytes(3) As Byte
-            b.GetBytes(bytes)
-            a = Convert.ToString(100000 + CInt(BitConverter.ToUInt32(bytes, 0) Mod 899999UI))
+            rng.GetBytes(bytes)
+            code = Convert.ToString(100000 + CInt(BitConverter.ToUInt32(bytes, 0) Mod 899999UI))
         End Using
         tries = 0
     End Sub
@@ -66,14 +66,14 @@ Public Class OTP
             Exit Sub
         End If
 
-        If tb_vercode.Text = a Then
+        If tb_vercode.Text = code Then
             Panel1.Visible = False
             Panel2.Visible = False
             Panel3.Visible = True
         Else
             'three wrong tries drop the code: a new one must be sent
             tries += 1
-            If tries = 3 Then a = Nothing
+            If tries = 3 Then code = Nothing
             MessageBox.Show("Invalid OTP!")
             Exit Sub
         End If

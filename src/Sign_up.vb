@@ -12,13 +12,13 @@ Public Class Sign_up
 
     Sub inputs()
 
-        Dim encrypted As New Encryptor
+        Dim encrypt As New Encryptor
 
         db_conn = New MySqlConnection
         db_conn.ConnectionString = ConfigurationManager.ConnectionStrings("accounts").ConnectionString
         Try
 
-            Dim password As String = encrypted.Encrypt(tb_pass.Text, tb_email.Text)
+            Dim password As String = encrypt.Encrypt(tb_pass.Text, tb_email.Text)
 
             db_conn.Open()
 
@@ -180,10 +180,10 @@ Public Class Sign_up
 
     Private Sub tb_email_TextChanged(sender As Object, e As EventArgs) Handles tb_email.TextChanged
         Dim pattern As New Regex("^[^@\s]+@gmail\.com$")
-        Dim mcount As Boolean = False
-        mcount = False
-        mcount = pattern.IsMatch(tb_email.Text)
-        If mcount = False Then
+        Dim matched As Boolean = False
+        matched = False
+        matched = pattern.IsMatch(tb_email.Text)
+        If matched = False Then
 
             emailcheck = False
         Else

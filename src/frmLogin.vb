@@ -24,10 +24,10 @@ Public Class frmLogin
 
         Try
             Me.db_conn = New MySqlConnection(ConfigurationManager.ConnectionStrings("accounts").ConnectionString)
-            Dim cmd As New MySqlDataAdapter("SELECT password FROM security_part.accounts WHERE email = @email", Me.db_conn)
-            cmd.SelectCommand.Parameters.AddWithValue("@email", tb_mail.Text)
+            Dim adapter As New MySqlDataAdapter("SELECT password FROM security_part.accounts WHERE email = @email", Me.db_conn)
+            adapter.SelectCommand.Parameters.AddWithValue("@email", tb_mail.Text)
             Dim dt As New DataTable()
-            cmd.Fill(dt)
+            adapter.Fill(dt)
             pass = dt.Rows(0)(0).ToString
             password = dec.Decrypt(pass, tb_mail.Text)
 
