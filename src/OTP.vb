@@ -160,9 +160,6 @@ Public Class OTP
         Dim hasSpecial As New Regex("[_,@,&,\-,*,#,%]")
         Dim hasUpper As New Regex("[A-Z]")
         Dim hasnum, hasupp, hassc As Boolean
-        hasnum = False
-        hassc = False
-        hasupp = False
         passcor = False
 
         hasupp = hasUpper.IsMatch(tb_pass.Text)

@@ -181,7 +181,6 @@ Public Class Sign_up
     Private Sub tb_email_TextChanged(sender As Object, e As EventArgs) Handles tb_email.TextChanged
         Dim pattern As New Regex("^[^@\s]+@gmail\.com$")
         Dim matched As Boolean = False
-        matched = False
         matched = pattern.IsMatch(tb_email.Text)
         If matched = False Then
 
@@ -201,9 +200,6 @@ Public Class Sign_up
         Dim matchernum As Boolean = False
         Dim matcherspecial As Boolean = False
 
-        matcheruppercase = False
-        matchernum = False
-        matcherspecial = False
         matcheruppercase = pupper.IsMatch(tb_pass.Text)
         matchernum = pnum.IsMatch(tb_pass.Text)
         matcherspecial = pspecial.IsMatch(tb_pass.Text)
