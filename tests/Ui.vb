@@ -60,7 +60,7 @@ Module Ui
     End Function
 
     Function Sql(query As String, email As String, Optional password As String = Nothing) As Object
-        Using conn As New MySqlConnection("host = 127.0.0.1; userid = root; Sslmode = none")
+        Using conn As New MySqlConnection(Configuration.ConfigurationManager.ConnectionStrings("accounts").ConnectionString)
             Dim cmd As New MySqlCommand(query, conn)
             cmd.Parameters.AddWithValue("@email", email)
             cmd.Parameters.AddWithValue("@password", password)
